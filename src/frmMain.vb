@@ -39,6 +39,7 @@ Public Class frmMain
 
             txtPassword.Text = txtPassword.Text & (Mid(strCharacters, intRand, 1))
         Next
+        rngCrypto.Dispose()
         Exit Sub
 
 ErrorHandler:
