@@ -18,6 +18,7 @@ Module modSecurity
     Public Function fncIsValidCode(ByVal strCode As String) As Boolean
         Dim shaHash As New System.Security.Cryptography.SHA256Managed()
         Dim bytHash() As Byte = shaHash.ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.UserName))
+        shaHash.Dispose()
 
         Return UCase(Trim(strCode)) = BitConverter.ToString(bytHash, 0, 8).Replace("-", "")
     End Function
